@@ -1,0 +1,2 @@
+Public Class AcuerdosProveedor_BE
+End Class

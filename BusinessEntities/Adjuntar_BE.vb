@@ -1,0 +1,2 @@
+Public Class Adjuntar_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class AfiliadoBE
+End Class

@@ -1,0 +1,2 @@
+Public Class Almacen_Movimiento_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Almacen_POS_BE
+End Class

@@ -1,0 +1,8 @@
+Public Class Aprobaciones_BE
+
+    Public Class AprobacionCuentaContable_BE
+    End Class
+
+    Public Class AprobacionesTipo_BE
+    End Class
+End Class

@@ -1,0 +1,2 @@
+Public Class Archivo_Ubicacion_Tipo_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Archivo_Ubicacion_Zona_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class BloqueosMacAddress_BE
+End Class

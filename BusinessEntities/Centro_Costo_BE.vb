@@ -1,0 +1,5 @@
+Public Class Centro_Costo_BE
+
+    Public Class DetalleBE
+    End Class
+End Class

@@ -1,0 +1,2 @@
+Public Class Cierre_Caja_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Cierre_Diario_Pos_BE
+End Class

@@ -1,0 +1,14 @@
+Public Class Clientes_BE
+
+    Public Class CreditosBE
+    End Class
+
+    Public Class DistribucionBE
+    End Class
+
+    Public Class ReferenciaVentasBE
+    End Class
+
+    Public Class ZonificacionBE
+    End Class
+End Class

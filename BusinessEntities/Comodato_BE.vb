@@ -1,0 +1,2 @@
+Public Class Comodato_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Compensacion_BE
+End Class

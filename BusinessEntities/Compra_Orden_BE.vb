@@ -1,0 +1,2 @@
+Public Class Compra_Orden_BE
+End Class

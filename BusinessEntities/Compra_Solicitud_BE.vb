@@ -1,0 +1,2 @@
+Public Class Compra_Solicitud_BE
+End Class

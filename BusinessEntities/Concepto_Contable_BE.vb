@@ -1,0 +1,2 @@
+Public Class Concepto_Contable_BE
+End Class

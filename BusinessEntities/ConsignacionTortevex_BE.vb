@@ -1,0 +1,2 @@
+Public Class ConsignacionTortevex_BE
+End Class

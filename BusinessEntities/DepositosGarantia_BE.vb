@@ -1,0 +1,2 @@
+Public Class DepositosGarantia_BE
+End Class

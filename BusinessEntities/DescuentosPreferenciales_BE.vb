@@ -1,0 +1,2 @@
+Public Class DescuentosPreferenciales_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Despachos_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class DetalleDestinoContableBE
+End Class

@@ -1,0 +1,2 @@
+Public Class Detalle_Caja_Banco_BE
+End Class

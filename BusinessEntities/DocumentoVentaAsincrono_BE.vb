@@ -1,0 +1,2 @@
+Public Class DocumentoVentaAsincrono_BE
+End Class

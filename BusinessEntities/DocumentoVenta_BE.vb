@@ -1,0 +1,2 @@
+Public Class DocumentoVenta_BE
+End Class

@@ -1,0 +1,5 @@
+Public Class Documento_BE
+
+    Public Class MotivosBE
+    End Class
+End Class

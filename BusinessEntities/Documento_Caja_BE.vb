@@ -1,0 +1,2 @@
+Public Class Documento_Caja_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Documento_Caja_Historial_BE
+End Class

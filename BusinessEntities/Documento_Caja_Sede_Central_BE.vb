@@ -1,0 +1,2 @@
+Public Class Documento_Caja_Sede_Central_BE
+End Class

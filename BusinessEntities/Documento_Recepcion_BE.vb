@@ -1,0 +1,2 @@
+Public Class Documento_Recepcion_BE
+End Class

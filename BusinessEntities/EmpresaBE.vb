@@ -1,0 +1,2 @@
+Public Class EmpresaBE
+End Class

@@ -1,0 +1,2 @@
+Public Class Empresa_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Erp_Acceso_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Erp_Grupo_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Financiamiento_BE
+End Class

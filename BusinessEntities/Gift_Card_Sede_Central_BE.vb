@@ -1,0 +1,2 @@
+Public Class Gift_Card_Sede_Central_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Gift_Pos_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Importaciones_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Inventario_BE
+End Class

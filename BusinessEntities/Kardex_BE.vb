@@ -1,0 +1,2 @@
+Public Class Kardex_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Kardex_POS_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class LegalBE
+End Class

@@ -1,0 +1,2 @@
+Public Class LineaContable_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Liquidacion_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Lista_Precio_BE
+End Class

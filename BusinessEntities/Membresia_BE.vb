@@ -1,0 +1,2 @@
+Public Class Membresia_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Movimiento_Cuenta_Banco_BE
+End Class

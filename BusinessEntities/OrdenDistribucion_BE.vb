@@ -1,0 +1,2 @@
+Public Class OrdenDistribucion_BE
+End Class

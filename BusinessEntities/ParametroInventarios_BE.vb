@@ -1,0 +1,2 @@
+Public Class ParametroInventarios_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Patronistas_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Pedidos_BE
+End Class

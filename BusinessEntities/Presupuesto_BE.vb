@@ -1,0 +1,2 @@
+Public Class Presupuesto_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Produccion_BE
+End Class

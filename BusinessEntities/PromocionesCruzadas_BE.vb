@@ -1,0 +1,2 @@
+Public Class PromocionesCruzadas_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class ProveedorBE
+End Class

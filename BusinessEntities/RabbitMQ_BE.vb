@@ -1,0 +1,5 @@
+Public Class RabbitMQ_BE
+
+    Public Class DetalleColaBE
+    End Class
+End Class

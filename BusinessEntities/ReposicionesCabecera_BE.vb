@@ -1,0 +1,2 @@
+Public Class ReposicionesCabecera_BE
+End Class

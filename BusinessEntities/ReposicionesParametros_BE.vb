@@ -1,0 +1,2 @@
+Public Class ReposicionesParametros_BE
+End Class

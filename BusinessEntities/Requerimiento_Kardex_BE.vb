@@ -1,0 +1,2 @@
+Public Class Requerimiento_Kardex_BE
+End Class

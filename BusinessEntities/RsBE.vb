@@ -1,0 +1,2 @@
+Public Class RsBE
+End Class

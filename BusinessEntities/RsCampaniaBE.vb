@@ -1,0 +1,2 @@
+Public Class RsCampaniaBE
+End Class

@@ -1,0 +1,2 @@
+Public Class Separaciones_BE
+End Class

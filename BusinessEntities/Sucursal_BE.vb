@@ -1,0 +1,5 @@
+Public Class Sucursal_BE
+
+    Public Class Sucursales_Ubicacion_BE
+    End Class
+End Class

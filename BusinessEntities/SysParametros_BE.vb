@@ -1,0 +1,2 @@
+Public Class SysParametros_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class TicketRecaudacion_BE
+End Class

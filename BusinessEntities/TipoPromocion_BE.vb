@@ -1,0 +1,2 @@
+Public Class TipoPromocion_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class TomaInventario_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class TransformacionesBE
+End Class

@@ -1,0 +1,2 @@
+Public Class Unidad_Medida_BE
+End Class

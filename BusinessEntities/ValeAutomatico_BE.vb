@@ -1,0 +1,2 @@
+Public Class ValeAutomatico_BE
+End Class

@@ -1,0 +1,2 @@
+Public Class Voucher_BE
+End Class

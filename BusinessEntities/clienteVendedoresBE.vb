@@ -1,0 +1,2 @@
+Public Class clienteVendedoresBE
+End Class

@@ -1,0 +1,27 @@
+' Stand-in for the data tier: Archivo_Ubicacion_Area_DAO answers from the in-memory store (BaseDatos.vb) in place of SQL Server.
+Public Class Archivo_Ubicacion_Area_DAO
+
+    Public Shared Function Actualiza(BE As Archivo_Ubicacion_Area_BE) As Boolean
+        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), BE)
+    End Function
+
+    Public Shared Function Contar_Registro(idubicacion_area As Integer) As Integer
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), idubicacion_area)
+    End Function
+
+    Public Shared Function Eliminar(idubicacion_area As Integer) As Boolean
+        Return BaseDatos.Eliminar(MethodBase.GetCurrentMethod(), idubicacion_area)
+    End Function
+
+    Public Shared Function Listar_Todos(filtro As String) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), filtro)
+    End Function
+
+    Public Shared Function Nuevo(BE As Archivo_Ubicacion_Area_BE) As Boolean
+        Return BaseDatos.Insertar(MethodBase.GetCurrentMethod(), BE)
+    End Function
+
+    Public Shared Function Obtener(idubicacion_area As Integer) As Archivo_Ubicacion_Area_BE
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), idubicacion_area)
+    End Function
+End Class

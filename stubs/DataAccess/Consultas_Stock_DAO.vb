@@ -1,0 +1,67 @@
+' Stand-in for the data tier: Consultas_Stock_DAO answers from the in-memory store (BaseDatos.vb) in place of SQL Server.
+Public Class Consultas_Stock_DAO
+
+    Public Shared Function Ajuste_Inventario(Codigo_Inventario As String, Codigo_Almacen As String, Flag_Diferecias As Boolean, Fecha As Date) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Codigo_Inventario, Codigo_Almacen, Flag_Diferecias, Fecha)
+    End Function
+
+    Public Shared Function Analisis_Movimientos_Logistica(Fecha_Incio As Date, Fecha_Fin As Date, Filtro As String) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Fecha_Incio, Fecha_Fin, Filtro)
+    End Function
+
+    Public Shared Function Analisis_Movimientos_PtoVta(Fecha_Incio As Date, Fecha_Fin As Date, Filtro As String) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Fecha_Incio, Fecha_Fin, Filtro)
+    End Function
+
+    Public Shared Function Bincard(Codigo_Almacen As String, Codigo_Categoria As String, Codigo_Linea As String, Codigo_Temporada As String, Codigo_Marca As String, Fecha_Incio As Date, Fecha_Fin As Date, Filtro As String) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Codigo_Almacen, Codigo_Categoria, Codigo_Linea, Codigo_Temporada, Codigo_Marca, Fecha_Incio, Fecha_Fin, Filtro)
+    End Function
+
+    Public Shared Function Kardex_Producto(Fecha_Incio As Date, Fecha_Fin As Date, Codigo_Almacen As String, Codigo_Producto As String, Codigo_Moneda As String) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Fecha_Incio, Fecha_Fin, Codigo_Almacen, Codigo_Producto, Codigo_Moneda)
+    End Function
+
+    Public Shared Function Kardex_Producto_Recalculo(Codigo_Producto As String, Codigo_Almacen As String, Fecha_Incio As Date, Fecha_Fin As Date) As Boolean
+        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), Codigo_Producto, Codigo_Almacen, Fecha_Incio, Fecha_Fin)
+    End Function
+
+    Public Shared Function Kardex_Producto_Recalculo_Inicio(Anio As Integer) As Boolean
+        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), Anio)
+    End Function
+
+    Public Shared Function Listar_Generico_Hijos(Codigo_Generico As String, Codigo_Producto As String) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Codigo_Generico, Codigo_Producto)
+    End Function
+
+    Public Shared Function Listar_Lista_Precio_Genericos(Codigo_Lista As Integer, Filtro As String, Tipo_Busqueda As Definiciones.eTipoBusqueda) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Codigo_Lista, Filtro, Tipo_Busqueda)
+    End Function
+
+    Public Shared Function Listar_Lista_Precio_Productos(Codigo_Lista As Integer, Filtro As String, Tipo_Busqueda As Definiciones.eTipoBusqueda) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Codigo_Lista, Filtro, Tipo_Busqueda)
+    End Function
+
+    Public Shared Function Listar_Saldos_Almacen(Codigo_Almacen As String, Codigo_Categoria As String, Codigo_Linea As String(), Codigo_Temporada As String(), Codigo_Marca As String(), Filtro As String, Tipo_Busqueda As Definiciones.eTipoBusqueda, Flag_Dias_Estancias As Boolean, Flag_Stock_Cero_Consultas As String) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Codigo_Almacen, Codigo_Categoria, Codigo_Linea, Codigo_Temporada, Codigo_Marca, Filtro, Tipo_Busqueda, Flag_Dias_Estancias, Flag_Stock_Cero_Consultas)
+    End Function
+
+    Public Shared Function Listar_Stock_Fecha(Codigo_Almacen As String, Codigo_Categoria As String, Codigo_Linea As String(), Codigo_Temporada As String(), Codigo_Marca As String(), Filtro As String, Tipo_Busqueda As Definiciones.eTipoBusqueda, Fecha As Date, Flag_Stock_Cero_Consultas As String) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Codigo_Almacen, Codigo_Categoria, Codigo_Linea, Codigo_Temporada, Codigo_Marca, Filtro, Tipo_Busqueda, Fecha, Flag_Stock_Cero_Consultas)
+    End Function
+
+    Public Shared Function Listar_Stock_Sucursal(TB_Prod As DataTable, Sucursal As String(), Flag_Stock_Cero_Consultas As String) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), TB_Prod, Sucursal, Flag_Stock_Cero_Consultas)
+    End Function
+
+    Public Shared Function Orden_Produccion(Codigo_Categoria As String, Codigo_Linea As String, Codigo_Temporada As String, Codigo_Marca As String, Filtro As String) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Codigo_Categoria, Codigo_Linea, Codigo_Temporada, Codigo_Marca, Filtro)
+    End Function
+
+    Public Shared Function Orden_Produccion_Detalle(Codigo_Producto As String) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Codigo_Producto)
+    End Function
+
+    Public Shared Function PartesAlmacen(Codigo_Almacen As String, Tipo_Mov_I_S As String, Fecha_Incio As Date, Fecha_Fin As Date) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Codigo_Almacen, Tipo_Mov_I_S, Fecha_Incio, Fecha_Fin)
+    End Function
+End Class

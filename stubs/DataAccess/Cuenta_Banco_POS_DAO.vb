@@ -1,0 +1,23 @@
+' Stand-in for the data tier: Cuenta_Banco_POS_DAO answers from the in-memory store (BaseDatos.vb) in place of SQL Server.
+Public Class Cuenta_Banco_POS_DAO
+
+    Public Shared Function Actualiza(BE As Cuenta_Banco_POS_BE) As Boolean
+        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), BE)
+    End Function
+
+    Public Shared Function Listar_Todos() As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod())
+    End Function
+
+    Public Shared Function Lista_CB(Flag_Todos As Boolean, Filtro As String) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Flag_Todos, Filtro)
+    End Function
+
+    Public Shared Function Nuevo(BE As Cuenta_Banco_POS_BE) As Boolean
+        Return BaseDatos.Insertar(MethodBase.GetCurrentMethod(), BE)
+    End Function
+
+    Public Shared Function Obtener(Cuenta_Banco As String) As Cuenta_Banco_POS_BE
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Cuenta_Banco)
+    End Function
+End Class

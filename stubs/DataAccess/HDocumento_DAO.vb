@@ -1,0 +1,19 @@
+' Stand-in for the data tier: HDocumento_DAO answers from the in-memory store (BaseDatos.vb) in place of SQL Server.
+Public Class HDocumento_DAO
+
+    Public Shared Function fnDelHDocumento(oEntity As HDocumentoBE) As List(Of HDocumentoBE)
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), oEntity)
+    End Function
+
+    Public Shared Function fnGetHDocumento(oEntity As HDocumentoBE) As List(Of HDocumentoBE)
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), oEntity)
+    End Function
+
+    Public Shared Function fnInsUpdHDocumento(oEntity As HDocumentoBE) As System.Data.Common.DbTransaction
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), oEntity)
+    End Function
+
+    Public Shared Function traerHDocumento(idDocumento As String) As HDocumentoBE
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), idDocumento)
+    End Function
+End Class

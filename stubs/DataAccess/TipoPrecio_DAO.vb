@@ -1,0 +1,19 @@
+' Stand-in for the data tier: TipoPrecio_DAO answers from the in-memory store (BaseDatos.vb) in place of SQL Server.
+Public Class TipoPrecio_DAO
+
+    Public Shared Function actualiza(be As TipoPrecio_BE) As Boolean
+        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), be)
+    End Function
+
+    Public Shared Sub nuevo(BE As TipoPrecio_BE)
+        BaseDatos.Insertar(MethodBase.GetCurrentMethod(), BE)
+    End Sub
+
+    Public Shared Function traerPrecioPorID(idprecio As Integer) As TipoPrecio_BE
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), idprecio)
+    End Function
+
+    Public Shared Function traerPrecios() As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod())
+    End Function
+End Class
