@@ -132,15 +132,15 @@ Public NotInheritable Class BaseDatos
     ''' <summary>
     ''' Whether a row matches one argument: Nothing when the argument names no column and is no
     ''' Integer Id (it does not filter). An Id argument matches the row's own Id where its column is empty.
+    ''' An entity matches on its key values (Id, Codigo, Fecha), or, holding none, the row that keeps it.
     ''' </summary>
     Private Shared Function Coincide(fila As DataRow, nombre As String, valor As Object) As Boolean?
         If valor Is Nothing OrElse TypeOf valor Is DBNull Then Return Nothing
         If valor.GetType().IsEnum Then valor = CInt(valor)
         Dim esId = nombre.StartsWith("Id", StringComparison.OrdinalIgnoreCase) AndAlso (TypeOf valor Is Integer OrElse TypeOf valor Is Long)
         If EsEntidad(valor) Then
-            If fila.Table.Columns.Contains(nombre) AndAlso fila(nombre) Is valor Then Return True
-            Dim claves = Propiedades(valor).Where(Function(p) p.Value IsNot Nothing AndAlso EsSimple(p.Value.GetType()) AndAlso (p.Key.StartsWith("Id", StringComparison.OrdinalIgnoreCase) OrElse p.Key.StartsWith("Codigo", StringComparison.OrdinalIgnoreCase)) AndAlso Not p.Value.Equals(Activator.CreateInstance(p.Value.GetType()))).ToList()
-            If claves.Count = 0 Then Return fila.Table.Columns.Contains(nombre)
+            Dim claves = Propiedades(valor).Where(Function(p) p.Value IsNot Nothing AndAlso EsSimple(p.Value.GetType()) AndAlso Regex.IsMatch(p.Key, "^(Id|Codigo|Fecha)", RegexOptions.IgnoreCase) AndAlso Not p.Value.Equals(Activator.CreateInstance(p.Value.GetType()))).ToList()
+            If claves.Count = 0 Then Return fila.Table.Columns.Contains(nombre) AndAlso fila(nombre) Is valor
             Return claves.All(Function(p) Coincide(fila, p.Key, p.Value).GetValueOrDefault())
         End If
         If fila.Table.Columns.Contains(nombre) AndAlso Not IsDBNull(fila(nombre)) Then

@@ -65,16 +65,16 @@ Public Class Consultas_Ventas_Caja_DAO
         Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Fecha_Incio, Fecha_Fin, Opcion)
     End Function
 
-    Public Shared Function ProductosVendidosDetallado(Codigo_Marca As Integer, Fecha_Incio As Date, Fecha_Fin As Date, HoraIni As Object, HoraFin As String) As DataTable
-        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Codigo_Marca, Fecha_Incio, Fecha_Fin, HoraIni, HoraFin)
+    Public Shared Function ProductosVendidosDetallado(Codigo_Marca As Integer, Fecha_Incio As Date, Fecha_Fin As Date, Hora As Object, HoraFin As String) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Codigo_Marca, Fecha_Incio, Fecha_Fin, Hora, HoraFin)
     End Function
 
     Public Shared Function ProductosVendidosDetalladoPorHora(Codigo_Marca As Integer, Fecha_Incio As Date, Fecha_Fin As Date, HoraIni As Date, HoraFin As Date) As DataTable
         Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Codigo_Marca, Fecha_Incio, Fecha_Fin, HoraIni, HoraFin)
     End Function
 
-    Public Shared Function ProductosVendidosResumen(Codigo_Marca As Integer, Fecha_Incio As Date, Fecha_Fin As Date, HoraIni As Object, HoraFin As String) As DataTable
-        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Codigo_Marca, Fecha_Incio, Fecha_Fin, HoraIni, HoraFin)
+    Public Shared Function ProductosVendidosResumen(Codigo_Marca As Integer, Fecha_Incio As Date, Fecha_Fin As Date, Hora As Object, HoraFin As String) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Codigo_Marca, Fecha_Incio, Fecha_Fin, Hora, HoraFin)
     End Function
 
     Public Shared Function VentasDia(Fecha_Incio As Date, Fecha_Fin As Date) As DataTable

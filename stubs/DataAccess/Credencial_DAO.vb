@@ -10,11 +10,11 @@ Public Class Credencial_DAO
     End Function
 
     Public Shared Function CreaCredencial(Codigo As String) As Boolean
-        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), Codigo)
+        Return BaseDatos.Insertar(MethodBase.GetCurrentMethod(), Codigo)
     End Function
 
     Public Shared Function CreaCredenciales() As Boolean
-        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod())
+        Return BaseDatos.Insertar(MethodBase.GetCurrentMethod())
     End Function
 
     Public Shared Function ExisteCredencial() As Boolean

@@ -122,7 +122,7 @@ Public Class Documento_Transaccion_DAO
     End Function
 
     Public Shared Function Obener_Id_Transaccion(Codigo_Documento As String, Numero_Serie As Integer, Numero_Documento As Integer) As Integer
-        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), Codigo_Documento, Numero_Serie, Numero_Documento)
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Codigo_Documento, Numero_Serie, Numero_Documento)
     End Function
 
     Public Shared Function ObtenerFecha(idTransaccion As Integer, Fecha As Date, Movimiento As Integer) As Boolean
@@ -141,8 +141,8 @@ Public Class Documento_Transaccion_DAO
         Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), idvedendor, desde, hasta)
     End Function
 
-    Public Shared Function registraMovimientos(movimientos As List(Of Documento_Transaccion_BE.MovimientoBE)) As DataTable
-        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), movimientos)
+    Public Shared Function registraMovimientos(movimientos As List(Of Documento_Transaccion_BE.MovimientoBE)) As Integer
+        Return BaseDatos.Insertar(MethodBase.GetCurrentMethod(), movimientos)
     End Function
 
     Public Shared Function ResumenFacturaElectronica(nroDocumento As String) As Boolean

@@ -2,7 +2,7 @@
 Public Class Gift_Card_Sede_Central_DAO
 
     Public Shared Function Genera_Voucher_Contable_GC_Corporativo(Gift_Card As String) As Boolean
-        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), Gift_Card)
+        Return BaseDatos.Insertar(MethodBase.GetCurrentMethod(), Gift_Card)
     End Function
 
     Public Shared Function ListaCabecera() As DataTable

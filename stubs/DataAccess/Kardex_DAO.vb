@@ -122,7 +122,7 @@ Public Class Kardex_DAO
     End Function
 
     Public Shared Function Genera_Voucher_Contable_Kardex_Movimiento(IdKardex As Integer) As Boolean
-        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), IdKardex)
+        Return BaseDatos.Insertar(MethodBase.GetCurrentMethod(), IdKardex)
     End Function
 
     Public Shared Function ItemsFacturadosPorIDKardex(idkardex As Integer) As DataTable

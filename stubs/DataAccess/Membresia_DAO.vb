@@ -10,7 +10,7 @@ Public Class Membresia_DAO
     End Function
 
     Public Shared Function Genera_Asistencia(Codigo_Admision As Integer, Codigo_Membresia As Integer, Clase As Integer, IdAuditoria As Integer, IdProfesor As Integer, Nivel As Integer) As Boolean
-        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), Codigo_Admision, Codigo_Membresia, Clase, IdAuditoria, IdProfesor, Nivel)
+        Return BaseDatos.Insertar(MethodBase.GetCurrentMethod(), Codigo_Admision, Codigo_Membresia, Clase, IdAuditoria, IdProfesor, Nivel)
     End Function
 
     Public Shared Function Listar_Todos_Asistencias(Codigo_Admision As Integer, Codigo_Membresia As Integer) As DataTable

@@ -58,11 +58,11 @@ Public Class Provision_DAO
     End Function
 
     Public Shared Function Obener_Id_Provision(Tipo_Persona As Integer, IdPersona As Integer, Codigo_Documento As String, Documento As String, Filtro As String) As Integer
-        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), Tipo_Persona, IdPersona, Codigo_Documento, Documento, Filtro)
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Tipo_Persona, IdPersona, Codigo_Documento, Documento, Filtro)
     End Function
 
     Public Shared Function Obener_Id_Provision_Retencion(Establecimiento As Integer, Punto_Emision As Integer, Numero As Integer, Autorizacion As String) As Integer
-        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), Establecimiento, Punto_Emision, Numero, Autorizacion)
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Establecimiento, Punto_Emision, Numero, Autorizacion)
     End Function
 
     Public Shared Function Obener_Tipo_Top(IdProvision As Integer) As String
@@ -98,6 +98,6 @@ Public Class Provision_DAO
     End Function
 
     Public Shared Function Registra(Comprobante_Detraccion As String, IdProvision As Integer, IdAuditoria As Integer) As Boolean
-        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), Comprobante_Detraccion, IdProvision, IdAuditoria)
+        Return BaseDatos.Insertar(MethodBase.GetCurrentMethod(), Comprobante_Detraccion, IdProvision, IdAuditoria)
     End Function
 End Class

@@ -30,15 +30,15 @@ Public Class UsuarioDAO
     End Function
 
     Public Shared Function EsAccesible(Programa As Definiciones.ePrograma) As Boolean
-        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), Programa)
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Programa)
     End Function
 
     Public Shared Function EsAccesible(Programa As Definiciones.ePrograma, Tipo_Acceso As Definiciones.eTipoAcceso) As Boolean
-        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), Programa, Tipo_Acceso)
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Programa, Tipo_Acceso)
     End Function
 
     Public Shared Function EsAccesibleModulo(Modulo As Definiciones.eModulo) As Boolean
-        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), Modulo)
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Modulo)
     End Function
 
     Public Shared Function ExisteLogin(LogActual As String, LogNuevo As String) As Boolean

@@ -94,7 +94,7 @@ Public Class Varios_DAO
     End Function
 
     Public Shared Function ObenerDiasPago(Codigo_ForPag As String) As Integer
-        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), Codigo_ForPag)
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Codigo_ForPag)
     End Function
 
     Public Shared Function ObenerIGV() As Decimal
