@@ -139,7 +139,7 @@ Public NotInheritable Class BaseDatos
         If valor.GetType().IsEnum Then valor = CInt(valor)
         Dim esId = nombre.StartsWith("Id", StringComparison.OrdinalIgnoreCase) AndAlso (TypeOf valor Is Integer OrElse TypeOf valor Is Long)
         If EsEntidad(valor) Then
-            Dim claves = Propiedades(valor).Where(Function(p) p.Value IsNot Nothing AndAlso EsSimple(p.Value.GetType()) AndAlso Regex.IsMatch(p.Key, "^(Id|Codigo|Fecha)", RegexOptions.IgnoreCase) AndAlso Not p.Value.Equals(Activator.CreateInstance(p.Value.GetType()))).ToList()
+            Dim claves = Propiedades(valor).Where(Function(p) p.Value IsNot Nothing AndAlso EsSimple(p.Value.GetType()) AndAlso Regex.IsMatch(p.Key, "^(Id|Codigo|Fecha)", RegexOptions.IgnoreCase) AndAlso Not p.Value.Equals(If(TypeOf p.Value Is String, "", Activator.CreateInstance(p.Value.GetType())))).ToList()
             If claves.Count = 0 Then Return fila.Table.Columns.Contains(nombre) AndAlso fila(nombre) Is valor
             Return claves.All(Function(p) Coincide(fila, p.Key, p.Value).GetValueOrDefault())
         End If

@@ -1,0 +1,88 @@
+Public Class OperacionesTests
+
+    <Fact>
+    Public Sub Orden_de_compra_se_aprueba_y_anula()
+        Dim BE As New Compra_Orden_BE
+        Dim IdOrden = Compra_Orden_BL.Nuevo(BE)
+        Assert.Same(BE, Compra_Orden_BL.Obtener_Cabecera(IdOrden))
+        Assert.True(Compra_Orden_BL.envioAprobacion(IdOrden, "ana", 1))
+        Assert.True(Compra_Orden_BL.Aprueba(IdOrden, 2, "conforme"))
+        Assert.Equal(1, Compra_Orden_BL.Listar_Todos_Cabecera(Today, Today, "Obs_Aprobado = 'conforme' AND codigo_usuario = 'ana'").Rows.Count)
+        Assert.True(Compra_Orden_BL.Anula(IdOrden, 3, "sin stock"))
+        Assert.Equal(1, Compra_Orden_BL.Listar_Todos_Cabecera(Today, Today, "Documento = 'sin stock'").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Importacion_con_packing_list_y_liquidacion()
+        Dim Importacion As New Importaciones_BL, Packing As New PackingList_BL, Gastos As New DataTable
+        Dim IdImportacion = Importacion.nuevo(New Importaciones_BE, New DataTable, New DataTable, Gastos, New DataTable)
+        Dim IdPacking = Packing.nuevo(New PackingList_BE, New DataTable, New DataTable, New DataTable)
+        Assert.Same(Gastos, Importacion.traerDetalleGastos(IdImportacion).Rows(0)("TBGastos"))
+        Assert.True(Importacion.cambiarEstado(IdImportacion, 1, "C", "cerrada"))
+        Assert.Equal(1, Importacion.traerImportacionesSegunFiltro("codigo_estado = 'C'").Rows.Count)
+        Assert.True(Packing.eliminar(IdPacking, 1))
+        Assert.Equal(0, Packing.traerComprasPackingBultos(IdPacking).Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Almacen_registra_y_consulta_stock()
+        BaseDatos.AgregarFila("Almacen", "idAlmacen", 21, "codigo_producto", "MED-01", "Stock", 8D)
+        Assert.Equal(8D, Almacen_BL.ConsultarStockPorAlmacenPorCodigo(21, "MED-01"))
+        Assert.Equal(0D, Almacen_BL.ConsultarStockPorAlmacenPorCodigo(22, "MED-01"))
+        Dim BE As New Kardex_BE
+        Dim IdKardex = Kardex_BL.Nuevo(BE)
+        Assert.Same(BE, Kardex_BL.Obtener_Cabecera(IdKardex))
+    End Sub
+
+    <Fact>
+    Public Sub Auditoria_de_costos_procesa_la_tabla()
+        Dim TB As New DataTable
+        TB.Columns.Add("marca")
+        TB.Columns.Add("categoria")
+        TB.Columns.Add("linea")
+        TB.Rows.Add("TVZ", "CAMISAS", "VERANO")
+        Assert.True(AuditoriaCosto_BL.Procesar_Costos(Today, Today, TB, "S"))
+        Assert.True(AuditoriaCosto_BL.Procesar_Costos(Today, Today, Nothing, "S"))
+        Dim Filas = BaseDatos.Tabla("AuditoriaCosto").Select("flag_automatico = 'S'")
+        Assert.Single(Filas)
+        Assert.Equal({"TVZ", "CAMISAS", "VERANO"}, {Filas(0)("marca"), Filas(0)("categoria"), Filas(0)("linea")})
+    End Sub
+
+    Private Shared Function Cuotas(ParamArray filas()() As Object) As DataTable
+        Dim TB As New DataTable
+        For Each Columna In {"Contribucion", "fecha", "idLocal", "Importe", "Codigo_Moneda"}
+            TB.Columns.Add(Columna)
+        Next
+        For Each fila In filas
+            TB.Rows.Add(fila)
+        Next
+        Return TB
+    End Function
+
+    <Fact>
+    Public Sub Importar_cuotas_inserta_y_luego_actualiza()
+        Dim Dia = New Date(2026, 3, 1)
+        ReposicionesLocalCuota_BL.ProcesoImportacion(Cuotas({0.1D, Dia, 501, 1000D, "PEN"}))
+        ReposicionesLocalCuota_BL.ProcesoImportacion(Cuotas({0.2D, Dia, 501, 1500D, "PEN"}, {0.3D, Dia, 502, 700D, "PEN"}))
+
+        Dim Filas = ReposicionesLocalCuota_BL.Listar_Todos("IdLocal IN (501, 502)")
+        Assert.Equal(2, Filas.Rows.Count)
+        Assert.Equal(1500D, CDec(Filas.Select("IdLocal = 501")(0)("Importe")))
+        Assert.Equal(700D, CDec(Filas.Select("IdLocal = 502")(0)("Importe")))
+    End Sub
+
+    <Fact>
+    Public Sub Venta_registra_caja_y_cierre()
+        Dim Movimiento As New Movimiento_Caja_Venta_BE
+        Assert.True(Movimiento_Caja_Venta_BL.Nuevo(Movimiento))
+        Dim Caja = Movimiento_Caja_Venta_BL.Listar_Todos("BCP", "191", Today, Today)
+        Assert.Contains(Caja.Rows.Cast(Of DataRow), Function(f) f("BE") Is Movimiento)
+
+        Dim Cierre As New DataTable
+        Assert.True(CierreCaja_BL.Nuevo(New CierreCaja_BE, Cierre, "S"))
+        Assert.True(CierreCaja_BL.Actualizar(Today, 1, 2, "BCP", "191"))
+        Assert.Equal(1, CierreCaja_BL.Existe(Today, 1, 2, "BCP", "191").Rows.Count)
+        Assert.True(DocumentoVenta_BL.anular(9001, 1, 0, 0, "error", "N"))
+        Assert.Equal(1, DocumentoVenta_BL.Listar_Todos_Detalles(9001).Rows.Count)
+    End Sub
+End Class
