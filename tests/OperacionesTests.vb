@@ -10,6 +10,15 @@ Public Class OperacionesTests
         Assert.Equal(1, Compra_Orden_BL.Listar_Todos_Cabecera(Today, Today, "Obs_Aprobado = 'conforme' AND codigo_usuario = 'ana'").Rows.Count)
         Assert.True(Compra_Orden_BL.Anula(IdOrden, 3, "sin stock"))
         Assert.Equal(1, Compra_Orden_BL.Listar_Todos_Cabecera(Today, Today, "Documento = 'sin stock'").Rows.Count)
+        Assert.True(Compra_Orden_BL.cambiaEstadoOC(IdOrden, 4, "AT", "atendida", ""))
+        Assert.Equal(1, Compra_Orden_BL.Listar_Todos_Cabecera(Today, Today, "codigo_estado = 'AT' AND Valor = 2").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Aprobador_superior_llega_como_tabla_hash()
+        BaseDatos.AgregarFila("Compra_Orden", "idbandeja", 70, "nivel", 2, "codigo_usuario", "jefe")
+        Assert.Equal("jefe", Compra_Orden_BL.buscaAprobadorSuperior(70, 2, False)("codigo_usuario"))
+        Assert.Empty(Compra_Orden_BL.buscaAprobadorSuperior(70, 3, False))
     End Sub
 
     <Fact>
@@ -82,6 +91,11 @@ Public Class OperacionesTests
         Assert.True(CierreCaja_BL.Nuevo(New CierreCaja_BE, Cierre, "S"))
         Assert.True(CierreCaja_BL.Actualizar(Today, 1, 2, "BCP", "191"))
         Assert.Equal(1, CierreCaja_BL.Existe(Today, 1, 2, "BCP", "191").Rows.Count)
+        Dim Detalle As New DDocumentoBE, Documentos As New DDocumentoBL
+        Assert.Same(Detalle, Documentos.fnInsUpdDDocumento(Detalle).Single())
+        Assert.Same(Detalle, Documentos.fnGetDDocumento(Detalle).Single())
+        Assert.Same(Detalle, Documentos.fnDelDDocumento(Detalle).Single())
+        Assert.Empty(Documentos.fnGetDDocumento(Detalle))
         Assert.True(DocumentoVenta_BL.anular(9001, 1, 0, 0, "error", "N"))
         Assert.Equal(1, DocumentoVenta_BL.Listar_Todos_Detalles(9001).Rows.Count)
     End Sub

@@ -49,10 +49,11 @@ Public NotInheritable Class BaseDatos
     Public Shared Function Eliminar(metodo As MethodBase, ParamArray valores() As Object) As Object
         Dim TB = Tabla(metodo.DeclaringType.Name)
         Dim filas = Buscar(TB, metodo, valores, True)
+        Dim resultado = Respuesta(metodo, TB, filas, filas.Count, filas.Count > 0)
         For Each fila In filas
             TB.Rows.Remove(fila)
         Next
-        Return Respuesta(metodo, TB, filas, filas.Count, filas.Count > 0)
+        Return resultado
     End Function
 
     Public Shared Function Leer(metodo As MethodBase, ParamArray valores() As Object) As Object
@@ -205,7 +206,7 @@ Public NotInheritable Class BaseDatos
             Return lista
         End If
         If tipo.Namespace = "TelviZo.BusinessEntities" AndAlso Not tipo.IsEnum Then Return If(filas.Count = 0, Activator.CreateInstance(tipo), Entidad(tipo, filas(0)))
-        If tipo Is GetType(Void) OrElse escalar Is Nothing Then Return If(tipo.IsValueType AndAlso tipo IsNot GetType(Void), Activator.CreateInstance(tipo), Nothing)
+        If tipo Is GetType(Void) OrElse escalar Is Nothing OrElse Not EsSimple(tipo) Then Return If(tipo.IsValueType AndAlso tipo IsNot GetType(Void), Activator.CreateInstance(tipo), Nothing)
         Return CTypeDynamic(escalar, tipo)
     End Function
 

@@ -2,7 +2,7 @@
 Public Class DDocumento_DAO
 
     Public Shared Function fnDelDDocumento(oEntity As DDocumentoBE) As List(Of DDocumentoBE)
-        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), oEntity)
+        Return BaseDatos.Eliminar(MethodBase.GetCurrentMethod(), oEntity)
     End Function
 
     Public Shared Function fnGetDDocumento(oEntity As DDocumentoBE) As List(Of DDocumentoBE)
@@ -10,6 +10,6 @@ Public Class DDocumento_DAO
     End Function
 
     Public Shared Function fnInsUpdDDocumento(oEntity As DDocumentoBE) As List(Of DDocumentoBE)
-        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), oEntity)
+        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), oEntity)
     End Function
 End Class

@@ -2,7 +2,7 @@
 Public Class HDocumento_DAO
 
     Public Shared Function fnDelHDocumento(oEntity As HDocumentoBE) As List(Of HDocumentoBE)
-        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), oEntity)
+        Return BaseDatos.Eliminar(MethodBase.GetCurrentMethod(), oEntity)
     End Function
 
     Public Shared Function fnGetHDocumento(oEntity As HDocumentoBE) As List(Of HDocumentoBE)
@@ -10,7 +10,7 @@ Public Class HDocumento_DAO
     End Function
 
     Public Shared Function fnInsUpdHDocumento(oEntity As HDocumentoBE) As System.Data.Common.DbTransaction
-        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), oEntity)
+        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), oEntity)
     End Function
 
     Public Shared Function traerHDocumento(idDocumento As String) As HDocumentoBE
