@@ -186,13 +186,12 @@ Public NotInheritable Class BaseDatos
     Private Shared Function Respuesta(metodo As MethodBase, TB As DataTable, filas As IList(Of DataRow), escalar As Object, logico As Boolean) As Object
         Dim tipo = DirectCast(metodo, MethodInfo).ReturnType
         If tipo Is GetType(Boolean) Then Return logico
-        If tipo Is GetType(DataTable) OrElse tipo Is GetType(Object) Then Return Copia(TB, filas)
+        If tipo Is GetType(DataTable) Then Return Copia(TB, filas)
         If tipo Is GetType(DataSet) Then
             Dim DS As New DataSet
             DS.Tables.Add(Copia(TB, filas))
             Return DS
         End If
-        If tipo Is GetType(DataRow()) Then Return Copia(TB, filas).Select()
         If tipo Is GetType(Hashtable) Then
             Dim HT As New Hashtable
             If filas.Count > 0 Then TB.Columns.Cast(Of DataColumn).ToList().ForEach(Sub(c) HT(c.ColumnName) = filas(0)(c))
@@ -223,7 +222,6 @@ Public NotInheritable Class BaseDatos
         For Each valor In fila.ItemArray
             If valor IsNot Nothing AndAlso tipo.IsInstanceOfType(valor) Then Return valor
         Next
-        If EsSimple(tipo) Then Return CTypeDynamic(fila.Table.Columns.Cast(Of DataColumn).Where(Function(c) c.ColumnName <> "Id").Select(Function(c) fila(c)).FirstOrDefault(), tipo)
         Dim BE = Activator.CreateInstance(tipo)
         For Each p In tipo.GetProperties().Where(Function(x) x.CanWrite AndAlso fila.Table.Columns.Contains(x.Name))
             If Not IsDBNull(fila(p.Name)) Then p.SetValue(BE, CTypeDynamic(fila(p.Name), p.PropertyType))
