@@ -60,7 +60,7 @@ Public NotInheritable Class BaseDatos
         Dim TB = Tabla(metodo.DeclaringType.Name)
         Dim filas = Buscar(TB, metodo, valores, False)
         Dim nombre = metodo.Name.ToLower()
-        Dim conteo = If(nombre.Contains("contar") OrElse nombre.Contains("count"), filas.Count, Escalar(metodo, filas, valores))
+        Dim conteo = If(nombre.Contains("contar") OrElse nombre.Contains("count"), filas.Count, Escalar(metodo, filas))
         Return Respuesta(metodo, TB, filas, conteo, filas.Count > 0)
     End Function
 
@@ -175,7 +175,7 @@ Public NotInheritable Class BaseDatos
     End Function
 
     ''' <summary>As ExecuteScalar: the first column of the first row that is neither an argument nor Id.</summary>
-    Private Shared Function Escalar(metodo As MethodBase, filas As List(Of DataRow), valores() As Object) As Object
+    Private Shared Function Escalar(metodo As MethodBase, filas As List(Of DataRow)) As Object
         If filas.Count = 0 Then Return Nothing
         Dim argumentos = metodo.GetParameters().Select(Function(p) p.Name.ToLower()).ToList()
         Return (From c In filas(0).Table.Columns.Cast(Of DataColumn)
@@ -209,7 +209,7 @@ Public NotInheritable Class BaseDatos
         Return CTypeDynamic(escalar, tipo)
     End Function
 
-    Private Shared Function Copia(TB As DataTable, filas As IEnumerable(Of DataRow)) As DataTable
+    Friend Shared Function Copia(TB As DataTable, filas As IEnumerable(Of DataRow)) As DataTable
         Dim resultado = TB.Clone()
         For Each fila In filas
             resultado.ImportRow(fila)

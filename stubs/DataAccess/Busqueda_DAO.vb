@@ -19,11 +19,11 @@ Public Class Busqueda_DAO
     End Function
 
     Public Shared Function Buscar(BE As Busqueda_BE) As DataTable
-        Return Copia(Filas(BE).Where(Function(f) PorTexto(f, BE.Valor)), BE)
+        Return BaseDatos.Copia(BaseDatos.Tabla(BE.Tabla), Filas(BE).Where(Function(f) PorTexto(f, BE.Valor)))
     End Function
 
     Public Shared Function Buscar_Todo(BE As Busqueda_BE) As DataTable
-        Return Copia(Filas(BE), BE)
+        Return BaseDatos.Copia(BaseDatos.Tabla(BE.Tabla), Filas(BE))
     End Function
 
     Private Shared Function Filas(BE As Busqueda_BE) As DataRow()
@@ -41,13 +41,5 @@ Public Class Busqueda_DAO
             BE.Valor = fila("Descripcion").ToString()
         End If
         Return BE
-    End Function
-
-    Private Shared Function Copia(filas As IEnumerable(Of DataRow), BE As Busqueda_BE) As DataTable
-        Dim TB = BaseDatos.Tabla(BE.Tabla).Clone()
-        For Each fila In filas
-            TB.ImportRow(fila)
-        Next
-        Return TB
     End Function
 End Class
