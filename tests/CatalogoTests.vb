@@ -7,6 +7,14 @@ Public Class CatalogoTests
         Assert.Same(BE, Persona_BL.Obtener(IdPersona))
         Assert.Equal(1, Persona_BL.Contar_Registro(IdPersona, 1))
         Assert.Equal(0, Persona_BL.Contar_Registro(IdPersona, 2))
+
+        Dim V1 As New Vendedor_BE, V2 As New Vendedor_BE
+        Dim Codigo1 = Vendedor_BL.Nuevo(V1, False), Codigo2 = Vendedor_BL.Nuevo(V2, False)
+        Assert.Same(V1, Vendedor_BL.Obtener(Codigo1))
+        Assert.Same(V2, Vendedor_BL.Obtener(Codigo2))
+        Dim Ninguno = Vendedor_BL.Obtener(9999)
+        Assert.NotSame(V1, Ninguno)
+        Assert.NotSame(V2, Ninguno)
     End Sub
 
     <Fact>

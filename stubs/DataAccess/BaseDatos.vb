@@ -58,7 +58,8 @@ Public NotInheritable Class BaseDatos
 
     Public Shared Function Leer(metodo As MethodBase, ParamArray valores() As Object) As Object
         Dim TB = Tabla(metodo.DeclaringType.Name)
-        Dim filas = Buscar(TB, metodo, valores, False)
+        Dim tipo = DirectCast(metodo, MethodInfo).ReturnType
+        Dim filas = Buscar(TB, metodo, valores, valores.Length > 0 AndAlso (EsSimple(tipo) OrElse tipo.Namespace = "TelviZo.BusinessEntities"))
         Dim nombre = metodo.Name.ToLower()
         Dim conteo = If(nombre.Contains("contar") OrElse nombre.Contains("count"), filas.Count, Escalar(metodo, filas))
         Return Respuesta(metodo, TB, filas, conteo, filas.Count > 0)
@@ -132,13 +133,13 @@ Public NotInheritable Class BaseDatos
 
     ''' <summary>
     ''' Whether a row matches one argument: Nothing when the argument names no column and is no
-    ''' Integer Id (it does not filter). An Id argument matches the row's own Id where its column is empty.
+    ''' Integer Id or Codigo (it does not filter). Such an argument matches the row's own Id where its column is empty.
     ''' An entity matches on its key values (Id, Codigo, Fecha), or, holding none, the row that keeps it.
     ''' </summary>
     Private Shared Function Coincide(fila As DataRow, nombre As String, valor As Object) As Boolean?
         If valor Is Nothing OrElse TypeOf valor Is DBNull Then Return Nothing
         If valor.GetType().IsEnum Then valor = CInt(valor)
-        Dim esId = nombre.StartsWith("Id", StringComparison.OrdinalIgnoreCase) AndAlso (TypeOf valor Is Integer OrElse TypeOf valor Is Long)
+        Dim esId = Regex.IsMatch(nombre, "^(Id|Codigo)", RegexOptions.IgnoreCase) AndAlso (TypeOf valor Is Integer OrElse TypeOf valor Is Long)
         If EsEntidad(valor) Then
             Dim claves = Propiedades(valor).Where(Function(p) p.Value IsNot Nothing AndAlso EsSimple(p.Value.GetType()) AndAlso Regex.IsMatch(p.Key, "^(Id|Codigo|Fecha)", RegexOptions.IgnoreCase) AndAlso Not p.Value.Equals(If(TypeOf p.Value Is String, "", Activator.CreateInstance(p.Value.GetType())))).ToList()
             If claves.Count = 0 Then Return fila.Table.Columns.Contains(nombre) AndAlso fila(nombre) Is valor
