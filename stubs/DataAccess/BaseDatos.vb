@@ -132,8 +132,8 @@ Public NotInheritable Class BaseDatos
     End Sub
 
     ''' <summary>
-    ''' Whether a row matches one argument: Nothing when the argument names no column and is no
-    ''' Integer Id or Codigo (it does not filter). Such an argument matches the row's own Id where its column is empty.
+    ''' Whether a row matches one argument. An Integer Id… or Codigo… argument matches the row's own Id where
+    ''' its column is missing or empty; any other argument that names no column gives Nothing (it does not filter).
     ''' An entity matches on its key values (Id, Codigo, Fecha), or, holding none, the row that keeps it.
     ''' </summary>
     Private Shared Function Coincide(fila As DataRow, nombre As String, valor As Object) As Boolean?
