@@ -3,11 +3,11 @@ Imports TelviZo.DataAccess
 Public Class AuditoriaCosto_BL
 
     Public Shared Function GetProductoParaReprocesarCosto(ByVal desde As DateTime, ByVal hasta As DateTime, ByVal filtro As String) As DataTable
-        Return AuditoriaCosto_DAO.GetProductoParaReprocesarCosto(desde, hasta, "")
+        Return AuditoriaCosto_DAO.GetProductoParaReprocesarCosto(desde, hasta, filtro)
     End Function
 
     Public Shared Function GetLogAuditoriaCostoEstadistica(ByVal desde As DateTime, ByVal hasta As DateTime, ByVal filtro As String) As DataSet
-        Return AuditoriaCosto_DAO.GetLogAuditoriaCostoEstadistica(desde, hasta, "")
+        Return AuditoriaCosto_DAO.GetLogAuditoriaCostoEstadistica(desde, hasta, filtro)
     End Function
 
 
@@ -27,7 +27,7 @@ Public Class AuditoriaCosto_BL
                 AuditoriaCosto_DAO.InsertarAuditoriaSaldo(TBDet, Fecha_Incio, Fecha_Fin, TBDet.Rows(0)("marca"), TBDet.Rows(0)("categoria"), TBDet.Rows(0)("linea"), flag_automatico)
             End If
         Catch ex As Exception
-
+            Return False
         End Try
 
 

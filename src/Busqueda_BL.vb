@@ -17,7 +17,7 @@ Public Class Busqueda_BL
 
         BE.Valor = Valor
 
-        Condicion = BE.Condicion & IIf(IsNothing(Filtro), "", " AND " & Filtro)
+        Condicion = BE.Condicion & IIf(String.IsNullOrEmpty(Filtro), "", " AND " & Filtro)
 
         BE.Condicion = Condicion
 
@@ -35,7 +35,7 @@ Public Class Busqueda_BL
                     BE = CargarBE(Busqueda)
                     BE.Valor = Valor
 
-                    Condicion = BE.Condicion & IIf(IsNothing(Filtro), "", " AND " & Filtro)
+                    Condicion = BE.Condicion & IIf(String.IsNullOrEmpty(Filtro), "", " AND " & Filtro)
                     BE.Condicion = Condicion
 
 
@@ -56,7 +56,7 @@ Public Class Busqueda_BL
                     BE = CargarBE(Busqueda)
                     BE.Valor = Valor
 
-                    Condicion = BE.Condicion & IIf(IsNothing(Filtro), "", " AND " & Filtro)
+                    Condicion = BE.Condicion & IIf(String.IsNullOrEmpty(Filtro), "", " AND " & Filtro)
                     BE.Condicion = Condicion
 
                     BE = Busqueda_DAO.BuscarBE(BE)
@@ -64,7 +64,7 @@ Public Class Busqueda_BL
                     BE = CargarBE(Busqueda)
                     BE.Valor = Valor
 
-                    Condicion = BE.Condicion & IIf(IsNothing(Filtro), "", " AND " & Filtro)
+                    Condicion = BE.Condicion & IIf(String.IsNullOrEmpty(Filtro), "", " AND " & Filtro)
                     BE.Condicion = Condicion
 
                     Filtrar(Busqueda, Valor, eTipoBusqueda.Inicio, Filtro, CargarTodo)
@@ -74,7 +74,7 @@ Public Class Busqueda_BL
                     BE = CargarBE(Busqueda)
                     BE.Valor = Valor
 
-                    Condicion = BE.Condicion & IIf(IsNothing(Filtro), "", " AND " & Filtro)
+                    Condicion = BE.Condicion & IIf(String.IsNullOrEmpty(Filtro), "", " AND " & Filtro)
                     BE.Condicion = Condicion
 
                     BE = Busqueda_DAO.BuscarBE(BE)
@@ -107,7 +107,7 @@ Public Class Busqueda_BL
 
         BE.Valor = Valor
 
-        Condicion = BE.Condicion & IIf(IsNothing(Filtro), "", " AND " & Filtro)
+        Condicion = BE.Condicion & IIf(String.IsNullOrEmpty(Filtro), "", " AND " & Filtro)
 
         BE.Condicion = Condicion
 

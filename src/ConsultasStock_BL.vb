@@ -63,7 +63,7 @@ Public Class ConsultasStock_BL
  ByVal Filtro As String, ByVal Tipo_Busqueda As Definiciones.eTipoBusqueda, ByVal desde As Date, ByVal hasta As Date, ByVal Flag_Stock_Cero_Consultas As String, ByVal codigo_producto As String, ByVal costo As Boolean, ByVal verStockPorAlmacen As Boolean) As DataTable
         Return ConsultasStock_DAO.bindCard(idalmacen, idcategoria, _
         Codigo_Linea, Codigo_Temporada, Codigo_Marca, _
-        Filtro, Tipo_Busqueda, desde, hasta, Flag_Stock_Cero_Consultas, codigo_producto, costo)
+        Filtro, Tipo_Busqueda, desde, hasta, Flag_Stock_Cero_Consultas, codigo_producto, costo, verStockPorAlmacen)
 
     End Function
     ''' <summary>

@@ -24,7 +24,7 @@ Public Class Documento_Transaccion_BL
     ''' </summary>
     Public Shared Function Nuevo_Online(ByVal BE As Documento_Transaccion_BE, ByVal Be_Vou As Voucher_BE, ByVal BE_Kardex As Kardex_BE, ByVal BEMovimiento As List(Of Documento_Transaccion_BE.MovimientoBE), Optional ByVal BEKardexConsig As Kardex_BE = Nothing, Optional ByVal objCola As Object = Nothing) As Integer
 
-        Return Documento_Transaccion_DAO.Nuevo_Online(BE, Be_Vou, BE_Kardex, BEMovimiento, BE_Kardex, objCola)
+        Return Documento_Transaccion_DAO.Nuevo_Online(BE, Be_Vou, BE_Kardex, BEMovimiento, BEKardexConsig, objCola)
 
     End Function
     Public Shared Function Obener_Documento_Referencia(ByVal idref As Integer) As String
@@ -69,7 +69,7 @@ Public Class Documento_Transaccion_BL
     ''' </summary>
     Public Shared Function Nuevo(ByVal BE As Documento_Transaccion_BE, ByVal Be_Vou As Voucher_BE, ByVal BE_Kardex As Kardex_BE, ByVal BEMovimiento As List(Of Documento_Transaccion_BE.MovimientoBE), Optional ByVal BEKArdexConsig As Kardex_BE = Nothing, Optional ByVal objCola As Object = Nothing) As Integer
 
-        Return Documento_Transaccion_DAO.Nuevo(BE, Be_Vou, BE_Kardex, BEMovimiento, BE_Kardex, objCola)
+        Return Documento_Transaccion_DAO.Nuevo(BE, Be_Vou, BE_Kardex, BEMovimiento, BEKArdexConsig, objCola)
 
     End Function
 

@@ -16,7 +16,7 @@ Public Class HDocumentoBL
         Return oHDocumentoDL.fnGetHDocumento(oEntity)
     End Function
     Public Function fnInsUpdHDocumento(ByVal oEntity As BusinessEntities.HDocumentoBE, ByVal transaccion As DbTransaction) As DbTransaction
-        Return oHDocumentoDL.fnInsUpdHDocumento(oEntity)
+        Return oHDocumentoDL.fnInsUpdHDocumento(oEntity, transaccion)
     End Function
     Public Function fnDelHDocumento(ByVal oEntity As BusinessEntities.HDocumentoBE) As List(Of BusinessEntities.HDocumentoBE)
         Return oHDocumentoDL.fnDelHDocumento(oEntity)

@@ -57,9 +57,11 @@ Public Class ImpresionTicket_BL
                 End If
 
                 printDoc.Print()
+                printDoc.Dispose()
+                Me.printFont.Dispose()
 
             Finally
-                Me.streamToPrint.Close()
+                If Me.streamToPrint IsNot Nothing Then Me.streamToPrint.Close()
             End Try
 
         Catch ex As Exception

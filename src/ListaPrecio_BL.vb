@@ -24,7 +24,7 @@ Public Class ListaPrecio_BL
         Return Lista_Precio_DAO.Listar_Todos_Detalles_Productos(Codigo_Lista, Codigo_Categoria, Codigo_Linea, Codigo_Temporada, Codigo_Marca, Filtro, Tipo_Busqueda, Flag_SC)
     End Function
     Public Shared Function traerListaPreciosDetalleItem(idlista As Integer, idprecio As Integer, Optional filtro As String = "") As DataTable
-        Return ListaPrecio_DAO.traerListaPreciosDetalleItem(idlista, idprecio, "")
+        Return ListaPrecio_DAO.traerListaPreciosDetalleItem(idlista, idprecio, filtro)
     End Function
 
     Public Shared Function traerListaPreciosDetalleItemOC(numero_orden As Integer) As DataTable

@@ -27,6 +27,7 @@ Public Class ReposicionesLocalCuota_BL
         ' One entity is reused across rows, and each row overwrites all five fields before saving.
         Dim BE As New ReposicionesLocalCuota_BE
         Dim fila As DataRow
+        Dim guardado As Boolean = True
         For Each fila In tablaImport.Rows
             With BE
                 .Contribucion = CDec(fila("Contribucion"))
@@ -40,11 +41,12 @@ Public Class ReposicionesLocalCuota_BL
             ' IdLocal 0 means no quota exists yet for this store and date, so the row is inserted.
             ' Otherwise the row is updated.
             If be2.IdLocal = 0 Then
-                ReposicionesLocalCuota_DAO.Nuevo(BE)
+                guardado = ReposicionesLocalCuota_DAO.Nuevo(BE) And guardado
             Else
-                ReposicionesLocalCuota_DAO.ActualizaDesdeImportacion(BE)
+                guardado = ReposicionesLocalCuota_DAO.ActualizaDesdeImportacion(BE) And guardado
             End If
 
         Next
+        Return guardado
     End Function
 End Class

@@ -2,7 +2,7 @@ Imports TelviZo.DataAccess
 Imports TelviZo.BusinessEntities
 Public Class TipoPrecio_BL
     Public Shared Function nuevo(BE As TipoPrecio_BE) As Boolean
-        TipoPrecio_DAO.nuevo(BE)
+        Return TipoPrecio_DAO.nuevo(BE)
     End Function
     ''' <summary>
     ''' Price types are read one at a time by id, or all together. traerPrecios takes no filter.

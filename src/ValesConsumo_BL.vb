@@ -17,7 +17,7 @@ Public Class ValesConsumo_BL
         Return DAO.actualizar(BE)
     End Function
     Public Function actualizarXnroVale(BE As ValesConsumo_BE) As Boolean
-        Return DAO.actualizar(BE)
+        Return DAO.actualizarXnroVale(BE)
     End Function
     Public Function eliminar(id As Integer) As Boolean
         Return DAO.eliminar(id)

@@ -36,10 +36,10 @@ Public Class Zonificacion_BL
         Return Zonificacion_DAO.editarZona(idzona, zona)
     End Function
     Public Shared Function editarRuta(idruta As Integer, ruta As String) As Boolean
-        Return Zonificacion_DAO.editarZona(idruta, ruta)
+        Return Zonificacion_DAO.editarRuta(idruta, ruta)
     End Function
     Public Shared Function editarModulo(idmodulo As Integer, modulo As String) As Boolean
-        Return Zonificacion_DAO.editarZona(idmodulo, modulo)
+        Return Zonificacion_DAO.editarModulo(idmodulo, modulo)
     End Function
     ''' <summary>
     ''' Each kind is deleted by its own id through its own DAO method.

@@ -14,6 +14,7 @@ Public Class BusquedaTests
         Dim BE = Busqueda_BL.Buscar(Definiciones.eBusqueda.Persona, "102", Nothing, False)
         Assert.True(BE.Encontrado)
         Assert.Equal("Ramos Eva", BE.Valor)
+        Assert.True(Busqueda_BL.Buscar(Definiciones.eBusqueda.Persona, "102", "", False).Encontrado)
 
         BE = Busqueda_BL.Buscar(Definiciones.eBusqueda.Producto, "Pantal")
         Assert.Equal("PAN-01", BE.ValorCodigo)
@@ -46,6 +47,7 @@ Public Class BusquedaTests
     Public Sub Filtrar_y_ubicar()
         Assert.Equal(2, Busqueda_BL.Filtrar(Definiciones.eBusqueda.Persona, "Ram", Definiciones.eTipoBusqueda.Inicio, Nothing, False).Rows.Count)
         Assert.Equal(3, Busqueda_BL.Filtrar(Definiciones.eBusqueda.Persona, "Ram", Definiciones.eTipoBusqueda.Inicio, Nothing, True).Rows.Count)
+        Assert.Equal(2, Busqueda_BL.Filtrar(Definiciones.eBusqueda.Persona, "Ram", Definiciones.eTipoBusqueda.Inicio, "", False).Rows.Count)
         Assert.Equal(1, Busqueda_BL.Filtrar(Definiciones.eBusqueda.Persona, "Ram", Definiciones.eTipoBusqueda.Contenido, "Zona = 'Sur'", False).Rows.Count)
         Assert.Equal("Ramirez Luis", Busqueda_BL.Ubicar(Definiciones.eBusqueda.Persona, "101").Valor)
     End Sub

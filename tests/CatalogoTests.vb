@@ -40,6 +40,7 @@ Public Class CatalogoTests
         Assert.Equal(1, BL.traerTodos(Today, Today, "idauditoria = 7").Rows.Count)
         Assert.True(BL.eliminar(IdVale))
         Assert.NotSame(BE, BL.traerPorID(IdVale))
+        Assert.True(TipoPrecio_BL.nuevo(New TipoPrecio_BE))
     End Sub
 
     <Fact>
@@ -49,5 +50,8 @@ Public Class CatalogoTests
         Assert.Equal(12.5D, ListaPrecio_BL.Obtener_Precio_MN(3, "MED-01", "V"))
         Assert.Equal(15D, ListaPrecio_BL.Obtener_Precio_MN(3, "MED-02", "V"))
         Assert.Equal(0D, ListaPrecio_BL.Obtener_Precio_MN(4, "MED-02", "V"))
+        BaseDatos.AgregarFila("ListaPrecio", "idlista", 8, "idprecio", 2, "Codigo_Producto", "MED-01")
+        BaseDatos.AgregarFila("ListaPrecio", "idlista", 8, "idprecio", 2, "Codigo_Producto", "MED-02")
+        Assert.Single(ListaPrecio_BL.traerListaPreciosDetalleItem(8, 2, "Codigo_Producto = 'MED-02'").Rows)
     End Sub
 End Class

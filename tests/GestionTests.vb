@@ -10,6 +10,12 @@ Public Class GestionTests
         BaseDatos.AgregarFila("Chequera", "Codigo_Banco", "BCP", "Cuenta_Banco", "191", "Secuencia", 4)
         Assert.True(Chequera_BL.Elimina("BCP", "191", 4))
         Assert.False(Chequera_BL.Elimina("BCP", "191", 4))
+
+        Dim Kardex As New Kardex_BE, Consignacion As New Kardex_BE
+        For Each IdDocumento In {Documento_Transaccion_BL.Nuevo(New Documento_Transaccion_BE, Voucher, Kardex, Nothing, Consignacion),
+                                 Documento_Transaccion_BL.Nuevo_Online(New Documento_Transaccion_BE, Voucher, Kardex, Nothing, Consignacion)}
+            Assert.Contains(Consignacion, Documento_Transaccion_BL.Listar_Todos_Cabecera(Today, Today, "Id = " & IdDocumento).Rows(0).ItemArray)
+        Next
     End Sub
 
     <Fact>

@@ -41,6 +41,19 @@ Public Class OperacionesTests
         Dim BE As New Kardex_BE
         Dim IdKardex = Kardex_BL.Nuevo(BE)
         Assert.Same(BE, Kardex_BL.Obtener_Cabecera(IdKardex))
+
+        BaseDatos.AgregarFila("ConsultasStock", "idcategoria", 6, "verStockPorAlmacen", True, "Almacen", "A1")
+        BaseDatos.AgregarFila("ConsultasStock", "idcategoria", 6, "verStockPorAlmacen", False, "Almacen", "Todos")
+        Dim Kardex = ConsultasStock_BL.bindCard("21", 6, Nothing, Nothing, Nothing, "", Definiciones.eTipoBusqueda.Inicio, Today, Today, "N", "MED-01", False, True)
+        Assert.Equal("A1", Kardex.Rows.Cast(Of DataRow).Single()("Almacen"))
+
+        Assert.True(Zonificacion_BL.nuevaRuta("Ruta norte"))
+        Assert.True(Zonificacion_BL.nuevaModulo("Modulo 1"))
+        Dim Zonas = Zonificacion_BL.traerRutas()
+        Assert.True(Zonificacion_BL.editarRuta(Zonas.Select("zona = 'Ruta norte'")(0)("Id"), "Ruta sur"))
+        Assert.True(Zonificacion_BL.editarModulo(Zonas.Select("zona = 'Modulo 1'")(0)("Id"), "Modulo 2"))
+        Assert.Single(Zonificacion_BL.traerRutas().Select("ruta = 'Ruta sur'"))
+        Assert.Single(Zonificacion_BL.traerModulos().Select("modulo = 'Modulo 2'"))
     End Sub
 
     <Fact>
@@ -52,6 +65,10 @@ Public Class OperacionesTests
         TB.Rows.Add("TVZ", "CAMISAS", "VERANO")
         Assert.True(AuditoriaCosto_BL.Procesar_Costos(Today, Today, TB, "S"))
         Assert.True(AuditoriaCosto_BL.Procesar_Costos(Today, Today, Nothing, "S"))
+        Assert.False(AuditoriaCosto_BL.Procesar_Costos(Today, Today, TB.Clone(), "S"))
+        Assert.True(AuditoriaCosto_BL.Procesar_Costos(Today, Today, TB, "N"))
+        Assert.Single(AuditoriaCosto_BL.GetProductoParaReprocesarCosto(Today, Today, "flag_automatico = 'S'").Rows)
+        Assert.Single(AuditoriaCosto_BL.GetLogAuditoriaCostoEstadistica(Today, Today, "flag_automatico = 'S'").Tables(0).Rows)
         Dim Filas = BaseDatos.Tabla("AuditoriaCosto").Select("flag_automatico = 'S'")
         Assert.Single(Filas)
         Assert.Equal({"TVZ", "CAMISAS", "VERANO"}, {Filas(0)("marca"), Filas(0)("categoria"), Filas(0)("linea")})
@@ -71,8 +88,8 @@ Public Class OperacionesTests
     <Fact>
     Public Sub Importar_cuotas_inserta_y_luego_actualiza()
         Dim Dia = New Date(2026, 3, 1)
-        ReposicionesLocalCuota_BL.ProcesoImportacion(Cuotas({0.1D, Dia, 501, 1000D, "PEN"}))
-        ReposicionesLocalCuota_BL.ProcesoImportacion(Cuotas({0.2D, Dia, 501, 1500D, "PEN"}, {0.3D, Dia, 502, 700D, "PEN"}))
+        Assert.True(ReposicionesLocalCuota_BL.ProcesoImportacion(Cuotas({0.1D, Dia, 501, 1000D, "PEN"})))
+        Assert.True(ReposicionesLocalCuota_BL.ProcesoImportacion(Cuotas({0.2D, Dia, 501, 1500D, "PEN"}, {0.3D, Dia, 502, 700D, "PEN"})))
 
         Dim Filas = ReposicionesLocalCuota_BL.Listar_Todos("IdLocal IN (501, 502)")
         Assert.Equal(2, Filas.Rows.Count)
@@ -96,7 +113,19 @@ Public Class OperacionesTests
         Assert.Same(Detalle, Documentos.fnGetDDocumento(Detalle).Single())
         Assert.Same(Detalle, Documentos.fnDelDDocumento(Detalle).Single())
         Assert.Empty(Documentos.fnGetDDocumento(Detalle))
+        Dim Transaccion As New TransaccionAbierta
+        Assert.Same(Transaccion, New HDocumentoBL().fnInsUpdHDocumento(New HDocumentoBE, Transaccion))
         Assert.True(DocumentoVenta_BL.anular(9001, 1, 0, 0, "error", "N"))
         Assert.Equal(1, DocumentoVenta_BL.Listar_Todos_Detalles(9001).Rows.Count)
     End Sub
+
+    Private Class TransaccionAbierta
+        Inherits Common.DbTransaction
+        Public Overrides ReadOnly Property IsolationLevel As IsolationLevel = IsolationLevel.ReadCommitted
+        Protected Overrides ReadOnly Property DbConnection As Common.DbConnection = Nothing
+        Public Overrides Sub Commit()
+        End Sub
+        Public Overrides Sub Rollback()
+        End Sub
+    End Class
 End Class

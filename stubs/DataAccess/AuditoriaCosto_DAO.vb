@@ -9,12 +9,12 @@ Public Class AuditoriaCosto_DAO
         Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), desde, hasta, codigo_producto, idalmacen)
     End Function
 
-    Public Shared Function GetLogAuditoriaCostoEstadistica(desde As Date, hasta As Date, Valor As String) As DataSet
-        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), desde, hasta, Valor)
+    Public Shared Function GetLogAuditoriaCostoEstadistica(desde As Date, hasta As Date, filtro As String) As DataSet
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), desde, hasta, filtro)
     End Function
 
-    Public Shared Function GetProductoParaReprocesarCosto(desde As Date, hasta As Date, Valor As String) As DataTable
-        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), desde, hasta, Valor)
+    Public Shared Function GetProductoParaReprocesarCosto(desde As Date, hasta As Date, filtro As String) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), desde, hasta, filtro)
     End Function
 
     Public Shared Sub InsertarAuditoriaSaldo(TBDet As DataTable, Fecha_Incio As Date, Fecha_Fin As Date, marca As Object, categoria As Object, linea As Object, flag_automatico As String)

@@ -21,8 +21,8 @@ Public Class ConsultasStock_DAO
         Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Codigo_Almacen, Codigo_Categoria, Codigo_Linea, Codigo_Temporada, Codigo_Marca, Fecha_Incio, Fecha_Fin, Filtro)
     End Function
 
-    Public Shared Function bindCard(idalmacen As String, idcategoria As Integer, Codigo_Linea As String(), Codigo_Temporada As String(), Codigo_Marca As String(), Filtro As String, Tipo_Busqueda As Definiciones.eTipoBusqueda, desde As Date, hasta As Date, Flag_Stock_Cero_Consultas As String, codigo_producto As String, costo As Boolean) As DataTable
-        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), idalmacen, idcategoria, Codigo_Linea, Codigo_Temporada, Codigo_Marca, Filtro, Tipo_Busqueda, desde, hasta, Flag_Stock_Cero_Consultas, codigo_producto, costo)
+    Public Shared Function bindCard(idalmacen As String, idcategoria As Integer, Codigo_Linea As String(), Codigo_Temporada As String(), Codigo_Marca As String(), Filtro As String, Tipo_Busqueda As Definiciones.eTipoBusqueda, desde As Date, hasta As Date, Flag_Stock_Cero_Consultas As String, codigo_producto As String, costo As Boolean, verStockPorAlmacen As Boolean) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), idalmacen, idcategoria, Codigo_Linea, Codigo_Temporada, Codigo_Marca, Filtro, Tipo_Busqueda, desde, hasta, Flag_Stock_Cero_Consultas, codigo_producto, costo, verStockPorAlmacen)
     End Function
 
     Public Shared Function bindCardLight(idalmacen As String, idcategoria As Integer, Codigo_Linea As String(), Codigo_Temporada As String(), Codigo_Marca As String(), Filtro As String, Tipo_Busqueda As Definiciones.eTipoBusqueda, desde As Date, hasta As Date, Flag_Stock_Cero_Consultas As String, codigo_producto As String, costo As Boolean) As DataTable

@@ -105,12 +105,12 @@ Public Class Documento_Transaccion_DAO
         Return BaseDatos.Insertar(MethodBase.GetCurrentMethod(), BE)
     End Function
 
-    Public Shared Function Nuevo(BE As Documento_Transaccion_BE, Be_Vou As Voucher_BE, BE_Kardex As Kardex_BE, BEMovimiento As List(Of Documento_Transaccion_BE.MovimientoBE), BE_Kardex2 As Kardex_BE, objCola As Object) As Integer
-        Return BaseDatos.Insertar(MethodBase.GetCurrentMethod(), BE, Be_Vou, BE_Kardex, BEMovimiento, BE_Kardex2, objCola)
+    Public Shared Function Nuevo(BE As Documento_Transaccion_BE, Be_Vou As Voucher_BE, BE_Kardex As Kardex_BE, BEMovimiento As List(Of Documento_Transaccion_BE.MovimientoBE), BEKardexConsig As Kardex_BE, objCola As Object) As Integer
+        Return BaseDatos.Insertar(MethodBase.GetCurrentMethod(), BE, Be_Vou, BE_Kardex, BEMovimiento, BEKardexConsig, objCola)
     End Function
 
-    Public Shared Function Nuevo_Online(BE As Documento_Transaccion_BE, Be_Vou As Voucher_BE, BE_Kardex As Kardex_BE, BEMovimiento As List(Of Documento_Transaccion_BE.MovimientoBE), BE_Kardex2 As Kardex_BE, objCola As Object) As Integer
-        Return BaseDatos.Insertar(MethodBase.GetCurrentMethod(), BE, Be_Vou, BE_Kardex, BEMovimiento, BE_Kardex2, objCola)
+    Public Shared Function Nuevo_Online(BE As Documento_Transaccion_BE, Be_Vou As Voucher_BE, BE_Kardex As Kardex_BE, BEMovimiento As List(Of Documento_Transaccion_BE.MovimientoBE), BEKardexConsig As Kardex_BE, objCola As Object) As Integer
+        Return BaseDatos.Insertar(MethodBase.GetCurrentMethod(), BE, Be_Vou, BE_Kardex, BEMovimiento, BEKardexConsig, objCola)
     End Function
 
     Public Shared Function Obener_Documento_Referencia(idref As Integer) As String

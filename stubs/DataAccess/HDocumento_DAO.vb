@@ -9,8 +9,9 @@ Public Class HDocumento_DAO
         Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), oEntity)
     End Function
 
-    Public Shared Function fnInsUpdHDocumento(oEntity As HDocumentoBE) As System.Data.Common.DbTransaction
-        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), oEntity)
+    Public Shared Function fnInsUpdHDocumento(oEntity As HDocumentoBE, transaccion As System.Data.Common.DbTransaction) As System.Data.Common.DbTransaction
+        BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), oEntity)
+        Return transaccion
     End Function
 
     Public Shared Function traerHDocumento(idDocumento As String) As HDocumentoBE

@@ -29,8 +29,8 @@ Public Class ListaPrecio_DAO
         Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), idlista)
     End Function
 
-    Public Shared Function traerListaPreciosDetalleItem(idlista As Integer, idprecio As Integer, Valor As String) As DataTable
-        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), idlista, idprecio, Valor)
+    Public Shared Function traerListaPreciosDetalleItem(idlista As Integer, idprecio As Integer, filtro As String) As DataTable
+        Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), idlista, idprecio, filtro)
     End Function
 
     Public Shared Function traerListaPreciosDetalleItemMaestros(idlista As Integer, idprecio As Integer) As DataTable

@@ -5,9 +5,9 @@ Public Class ReposicionesLocalCuota_DAO
         Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), BE)
     End Function
 
-    Public Shared Sub ActualizaDesdeImportacion(BE As ReposicionesLocalCuota_BE)
-        BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), BE)
-    End Sub
+    Public Shared Function ActualizaDesdeImportacion(BE As ReposicionesLocalCuota_BE) As Boolean
+        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), BE)
+    End Function
 
     Public Shared Function Listar_Todos(Filtro As String) As DataTable
         Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), Filtro)

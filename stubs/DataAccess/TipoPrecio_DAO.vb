@@ -5,9 +5,9 @@ Public Class TipoPrecio_DAO
         Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), be)
     End Function
 
-    Public Shared Sub nuevo(BE As TipoPrecio_BE)
-        BaseDatos.Insertar(MethodBase.GetCurrentMethod(), BE)
-    End Sub
+    Public Shared Function nuevo(BE As TipoPrecio_BE) As Boolean
+        Return BaseDatos.Insertar(MethodBase.GetCurrentMethod(), BE)
+    End Function
 
     Public Shared Function traerPrecioPorID(idprecio As Integer) As TipoPrecio_BE
         Return BaseDatos.Leer(MethodBase.GetCurrentMethod(), idprecio)

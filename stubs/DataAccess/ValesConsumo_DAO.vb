@@ -5,6 +5,10 @@ Public Class ValesConsumo_DAO
         Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), BE)
     End Function
 
+    Public Shared Function actualizarXnroVale(BE As ValesConsumo_BE) As Boolean
+        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), BE)
+    End Function
+
     Public Shared Function Anula(id As Integer, idauditoria As Integer) As Boolean
         Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), id, idauditoria)
     End Function

@@ -1,6 +1,14 @@
 ' Stand-in for the data tier: Zonificacion_DAO answers from the in-memory store (BaseDatos.vb) in place of SQL Server.
 Public Class Zonificacion_DAO
 
+    Public Shared Function editarModulo(idmodulo As Integer, modulo As String) As Boolean
+        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), idmodulo, modulo)
+    End Function
+
+    Public Shared Function editarRuta(idruta As Integer, ruta As String) As Boolean
+        Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), idruta, ruta)
+    End Function
+
     Public Shared Function editarZona(idzona As Integer, zona As String) As Boolean
         Return BaseDatos.Actualizar(MethodBase.GetCurrentMethod(), idzona, zona)
     End Function
