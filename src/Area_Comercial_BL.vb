@@ -24,9 +24,7 @@ Public Class Area_Comercial_BL
 
     Public Shared Function Nuevo(BE As AreaBE) As Boolean
 
-        Dim flag As Boolean = Area_Comercial_DAO.Nuevo(BE)
-
-        Return flag
+        Return Area_Comercial_DAO.Nuevo(BE)
 
     End Function
 
@@ -39,15 +37,13 @@ Public Class Area_Comercial_BL
     End Function
 
     Public Shared Function Actualiza(BE As AreaBE) As Boolean
-        Dim flag As Boolean = Area_Comercial_DAO.Actualiza(BE)
-        Return flag
+        Return Area_Comercial_DAO.Actualiza(BE)
     End Function
 
     ''' <summary>
     ''' With no As clause the return type is Object, so callers get the Boolean boxed.
     ''' </summary>
     Public Shared Function Eliminar(idZona As Integer, idArea As Integer)
-        Dim flag As Boolean = Area_Comercial_DAO.Eliminar(idZona, idArea)
-        Return flag
+        Return Area_Comercial_DAO.Eliminar(idZona, idArea)
     End Function
 End Class

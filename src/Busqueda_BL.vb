@@ -23,10 +23,7 @@ Public Class Busqueda_BL
 
         If BE.TipoCodigoInteger Then
 
-            Dim valvariable As Boolean
-            valvariable = Val(Valor) <> 0
-
-            If valvariable Then
+            If Val(Valor) <> 0 Then
 
                 BE = Busqueda_DAO.BuscarCodigo(BE)
 

@@ -28,7 +28,6 @@ Public Class Clientes_BL
     ''' supplied, even one that did not change.
     ''' </summary>
     Public Shared Function datosComplementarios(idpersona As Integer, idauditoria As Integer, ventas As Clientes_BE.ReferenciaVentasBE, distribucion As Clientes_BE.DistribucionBE, credito As Clientes_BE.CreditosBE, zonificacion As Clientes_BE.ZonificacionBE) As Boolean
-        Dim res = Clientes_DAO.datosComplementarios(idpersona, idauditoria, ventas, distribucion, credito, zonificacion)
-        Return res
+        Return Clientes_DAO.datosComplementarios(idpersona, idauditoria, ventas, distribucion, credito, zonificacion)
     End Function
 End Class

@@ -64,8 +64,7 @@ Public Class Credito_BL
     End Function
 
     Public Shared Function Actualiza(BE As Credito_BE, BE_Prov_Mov As List(Of Provision_BE.MovimientoBE), Be_Vou As Voucher_BE, BE_Doc As List(Of Documento_Transaccion_BE), BE_Doc_Mov As List(Of Documento_Transaccion_BE.MovimientoBE)) As Boolean
-        Dim flag As Boolean = Credito_DAO.Actualiza(BE, BE_Prov_Mov, Be_Vou, BE_Doc, BE_Doc_Mov)
-        Return flag
+        Return Credito_DAO.Actualiza(BE, BE_Prov_Mov, Be_Vou, BE_Doc, BE_Doc_Mov)
     End Function
 
 
@@ -74,8 +73,7 @@ Public Class Credito_BL
     ''' given.
     ''' </summary>
     Public Shared Function Anula(IdCredito As Integer, IdAuditoria As Integer, IdVoucher As Integer, IdAuditoria_Vou As Integer) As Boolean
-        Dim flag As Boolean = Credito_DAO.Anula(IdCredito, IdAuditoria, IdVoucher, IdAuditoria_Vou)
-        Return flag
+        Return Credito_DAO.Anula(IdCredito, IdAuditoria, IdVoucher, IdAuditoria_Vou)
     End Function
 
     ''' <summary>
@@ -83,13 +81,11 @@ Public Class Credito_BL
     ''' voucher entity.
     ''' </summary>
     Public Shared Function Cambio_Periodo(Fecha As Date, IdCredito As Integer, IdAuditoria As Integer, IdVoucher As Integer, IdAuditoria_Vou As Integer, Be_Vou As Voucher_BE, Glosa As String, Codigo_Estado As String) As Boolean
-        Dim flag As Boolean = Credito_DAO.Cambio_Periodo(Fecha, IdCredito, IdAuditoria, IdVoucher, IdAuditoria_Vou, Be_Vou, Glosa, Codigo_Estado)
-        Return flag
+        Return Credito_DAO.Cambio_Periodo(Fecha, IdCredito, IdAuditoria, IdVoucher, IdAuditoria_Vou, Be_Vou, Glosa, Codigo_Estado)
     End Function
 
     Public Shared Function Contabiliza(IdCredito As Integer, IdAuditoria As Integer, Be_Vou As Voucher_BE, Codigo_Estado As String) As Boolean
-        Dim flag As Boolean = Credito_DAO.Contabiliza(IdCredito, IdAuditoria, Be_Vou, Codigo_Estado)
-        Return flag
+        Return Credito_DAO.Contabiliza(IdCredito, IdAuditoria, Be_Vou, Codigo_Estado)
     End Function
 
     ''' <summary>
@@ -97,8 +93,7 @@ Public Class Credito_BL
     ''' Codigo_Concepto, IdAnexo and both area ids are all Integer, so a swap would still compile.
     ''' </summary>
     Public Shared Function Cambio_Cuenta_Partida_Concepto(IdCredito As Integer, IdAuditoria As Integer, Secuencia As Integer, Cuenta As String, Partida As String, Codigo_Concepto As Integer, Centro_Costo As String, IdAnexo As Integer, Be_Vou As Voucher_BE, Codigo_Estado As String, Area_Trabajo As Integer, Area_Trabajo_Gasto_Aprobacion As Integer, Codigo_Usuario_Gasto_Aprobacion As String) As Boolean
-        Dim flag As Boolean = Credito_DAO.Cambio_Cuenta_Partida_Concepto(IdCredito, IdAuditoria, Secuencia, Cuenta, Partida, Codigo_Concepto, Centro_Costo, IdAnexo, Be_Vou, Codigo_Estado, Area_Trabajo, Area_Trabajo_Gasto_Aprobacion, Codigo_Usuario_Gasto_Aprobacion)
-        Return flag
+        Return Credito_DAO.Cambio_Cuenta_Partida_Concepto(IdCredito, IdAuditoria, Secuencia, Cuenta, Partida, Codigo_Concepto, Centro_Costo, IdAnexo, Be_Vou, Codigo_Estado, Area_Trabajo, Area_Trabajo_Gasto_Aprobacion, Codigo_Usuario_Gasto_Aprobacion)
     End Function
 
 End Class

@@ -15,9 +15,7 @@ Public Class CuentaBanco_BL
 
     Public Shared Function Nuevo(BE As Cuenta_Banco_BE) As Boolean
 
-        Dim flag As Boolean = CuentaBanco_DAO.Nuevo(BE)
-
-        Return flag
+        Return CuentaBanco_DAO.Nuevo(BE)
 
     End Function
 
@@ -30,8 +28,7 @@ Public Class CuentaBanco_BL
     End Function
 
     Public Shared Function Actualiza(BE As Cuenta_Banco_BE) As Boolean
-        Dim flag As Boolean = CuentaBanco_DAO.Actualiza(BE)
-        Return flag
+        Return CuentaBanco_DAO.Actualiza(BE)
     End Function
 
     ''' <summary>

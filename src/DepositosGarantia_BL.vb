@@ -10,8 +10,7 @@ Public Class DepositosGarantia_BL
     End Function
 
     Public Shared Function eliminar(iddeposito As Integer) As Boolean
-        Dim flat = DepositosGarantia_DAO.eliminar(iddeposito)
-        Return flat
+        Return DepositosGarantia_DAO.eliminar(iddeposito)
     End Function
 
     Public Shared Function traerListaDepositos(desde As Date, hasta As Date) As DataTable

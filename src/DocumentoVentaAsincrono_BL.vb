@@ -9,8 +9,7 @@ Public Class DocumentoVentaAsincrono_BL
     Public Function ListarVentasLocalesDetalladas(idtransaccion As Integer) As TelviZo.BusinessEntities.DocumentoVentaAsincrono_BE
         ' The data layer takes the transaction id as text. CStr turns 1234 into "1234", with no
         ' grouping separators.
-        Dim ent As TelviZo.BusinessEntities.DocumentoVentaAsincrono_BE = DAO.ListarVentasLocalesDetalladas(CStr(idtransaccion))
-        Return ent
+        Return DAO.ListarVentasLocalesDetalladas(CStr(idtransaccion))
     End Function
     Public Function ListarVentasCabecera() As DataTable
         Dim vDatatable As DataTable = DAO.ListarVentasCabecera()

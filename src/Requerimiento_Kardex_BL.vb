@@ -46,8 +46,7 @@ Public Class Requerimiento_Kardex_BL
 
 
     Public Shared Function Actualiza(BE As Requerimiento_Kardex_BE) As Boolean
-        Dim flag As Boolean = Requerimiento_Kardex_DAO.Actualiza(BE)
-        Return flag
+        Return Requerimiento_Kardex_DAO.Actualiza(BE)
     End Function
 
     Public Shared Function Aprueba(IdRequerimiento As Integer, IdAuditoria As Integer, Obs_Aprobado As String, IsReqTela As Boolean) As Boolean
@@ -97,8 +96,7 @@ Public Class Requerimiento_Kardex_BL
     ''' the flag do not pass False, so the two paths need not behave alike.
     ''' </summary>
     Public Shared Function Actualiza(BE As Requerimiento_Kardex_BE, IsReqTela As Boolean) As Boolean
-        Dim flag As Boolean = Requerimiento_Kardex_DAO.Actualiza(BE, IsReqTela)
-        Return flag
+        Return Requerimiento_Kardex_DAO.Actualiza(BE, IsReqTela)
     End Function
 
     Public Shared Function Nuevo(BE As Requerimiento_Kardex_BE, IsReqTela As Boolean) As Integer
