@@ -35,7 +35,7 @@ Public Class ImpresionTicket_BL
         Try
             ' A new PrinterSettings starts out naming the Windows default printer, so the
             ' ticket goes there.
-            Dim a As New PrinterSettings
+            Dim ajustesPredeterminados As New PrinterSettings
             Try
                 ' Consolas is monospaced, so column-aligned receipt text stays aligned when
                 ' printed.
@@ -47,7 +47,7 @@ Public Class ImpresionTicket_BL
                 ' synchronously, so the close in Finally happens after every page is drawn.
                 Me.streamToPrint = New StreamReader(rutaArchivo)
                 Me.Documento = nroDocumento
-                impresora = a.PrinterName
+                impresora = ajustesPredeterminados.PrinterName
                 printDoc.PrinterSettings.PrinterName = impresora
 
                 If IsTermica = "1" Then
@@ -75,7 +75,7 @@ Public Class ImpresionTicket_BL
     ''' </summary>
     Private Sub pd_PrintPage2(ByVal [sender] As Object, ByVal ev As PrintPageEventArgs)
         Dim linesPerPage As Single = 0
-        Dim countCadenasImp As Single = 0
+        Dim yPos As Single = 0
         Dim count As Integer = 0
         Dim leftMargin As Single = ev.MarginBounds.Left
         Dim topMargin As Single = 20
@@ -92,8 +92,8 @@ Public Class ImpresionTicket_BL
             End If
             ' y = 20 + count * line height. Example: with a 12-unit line, count 3 lands at 20
             ' + 36 = 56. The x position is fixed at 10, whatever the page margins are.
-            countCadenasImp = topMargin + (count * printFont.GetHeight(ev.Graphics))
-            ev.Graphics.DrawString(line, printFont, Brushes.Black, 10, countCadenasImp, New StringFormat())
+            yPos = topMargin + (count * printFont.GetHeight(ev.Graphics))
+            ev.Graphics.DrawString(line, printFont, Brushes.Black, 10, yPos, New StringFormat())
             count += 1
         End While
 
@@ -114,7 +114,7 @@ Public Class ImpresionTicket_BL
     ''' </summary>
     Private Sub pd_PrintPage(ByVal [sender] As Object, ByVal ev As PrintPageEventArgs)
         Dim linesPerPage As Single = 0
-        Dim countCadenasImp As Single = 0
+        Dim yPos As Single = 0
         Dim count As Integer = 0
         Dim leftMargin As Single = ev.MarginBounds.Left
         Dim topMargin As Single = 20
@@ -140,8 +140,8 @@ Public Class ImpresionTicket_BL
             If line Is Nothing Then
                 Exit While
             End If
-            countCadenasImp = topMargin + (count * printFont.GetHeight(ev.Graphics))
-            ev.Graphics.DrawString(line, printFont, Brushes.Black, 10, countCadenasImp, New StringFormat())
+            yPos = topMargin + (count * printFont.GetHeight(ev.Graphics))
+            ev.Graphics.DrawString(line, printFont, Brushes.Black, 10, yPos, New StringFormat())
             count += 1
         End While
 
@@ -151,7 +151,7 @@ Public Class ImpresionTicket_BL
         Else
             ' Drawn at the y of the last printed line, 80 units wider and taller than the
             ' image. Example: 200x100 becomes 280x180.
-            ev.Graphics.DrawImage(printImagen, 30, countCadenasImp, CSng(printImagen.Width + 80), CSng(printImagen.Height + 80))
+            ev.Graphics.DrawImage(printImagen, 30, yPos, CSng(printImagen.Width + 80), CSng(printImagen.Height + 80))
             ev.HasMorePages = False
         End If
     End Sub

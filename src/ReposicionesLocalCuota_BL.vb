@@ -36,11 +36,11 @@ Public Class ReposicionesLocalCuota_BL
                 .Importe = CDec(fila("Importe"))
                 .Codigo_Moneda = CStr(fila("Codigo_Moneda"))
             End With
-            Dim be2 = ReposicionesLocalCuota_DAO.ObtenerPorLocalyFecha(CInt(fila("idLocal")), CDate(fila("fecha")))
+            Dim existente = ReposicionesLocalCuota_DAO.ObtenerPorLocalyFecha(CInt(fila("idLocal")), CDate(fila("fecha")))
 
             ' IdLocal 0 means no quota exists yet for this store and date, so the row is inserted.
             ' Otherwise the row is updated.
-            If be2.IdLocal = 0 Then
+            If existente.IdLocal = 0 Then
                 guardado = ReposicionesLocalCuota_DAO.Nuevo(BE) And guardado
             Else
                 guardado = ReposicionesLocalCuota_DAO.ActualizaDesdeImportacion(BE) And guardado
